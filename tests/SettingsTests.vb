@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class SettingsTests
     <Fact>
     Public Sub ShutdownSavesChangedSettings()
@@ -7,5 +9,14 @@ Public Class SettingsTests
         GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(My.Application, Nothing)
         My.Settings.Reload()
         Assert.Equal(27100, My.Settings.Port)
+    End Sub
+
+    <Fact>
+    Public Sub SaveKeepsStringDefaults()
+        My.Settings.Port = 27200
+        My.Settings.Save()
+        My.Settings.Reload()
+        Assert.Equal(27200, My.Settings.Port)
+        Assert.Equal(My.Settings.Properties("ServerName").DefaultValue, My.Settings.ServerName)
     End Sub
 End Class
